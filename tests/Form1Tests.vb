@@ -1,4 +1,3 @@
-Imports System.Text.RegularExpressions
 Imports Xunit
 
 ' Drives Form1 as a user would, through its own controls and handlers. Needs an X display.
