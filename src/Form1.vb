@@ -15,6 +15,10 @@ Public Class Form1
                 Exit Sub
             End If
         End If
+        If Val(Length.Text) > Integer.MaxValue Or Val(Length.Text) < Integer.MinValue Then
+            MsgBox("That Length is out of range!")
+            Exit Sub
+        End If
 
         ' Val reads only the leading number, so "12abc" gives 12 and non-numeric text gives 0. A
         ' length of 0 or less skips the loop.

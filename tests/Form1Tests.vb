@@ -41,6 +41,15 @@ Public Class Form1Tests
     Public Sub GenerateGivesThatManyLetters()
         Dim f = Generated("12")
         Assert.Matches("^[A-Za-z]{12}$", f.txResult.Text)
+
+        ' A length past Integer's range gives a message (closed here) instead of a crash.
+        Using closer As New Timer() With {.Interval = 200}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o IsNot f)?.Close()
+            closer.Start()
+            f.Length.Text = "99999999999"
+            f.btnGenerate.PerformClick()
+        End Using
+        Assert.Matches("^[A-Za-z]{12}$", f.txResult.Text)
         f.Close()
     End Sub
 
