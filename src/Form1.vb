@@ -22,23 +22,23 @@ Public Class Form1
 
         ' Val reads only the leading number, so "12abc" gives 12 and non-numeric text gives 0. A
         ' length of 0 or less skips the loop.
-        Dim Ileranierowe As Integer = Val(Length.Text)
+        Dim resultLength As Integer = Val(Length.Text)
         Dim startsString As String = StartsWith.Text
 
         Select Case cbAdvanced.CheckState
             Case CheckState.Checked
                 Select Case cbStartsWith.CheckState
                     Case CheckState.Checked
-                        txResult.Text = startsString & ADVgen(Ileranierowe)
+                        txResult.Text = startsString & ADVgen(resultLength)
                     Case CheckState.Unchecked
-                        txResult.Text = ADVgen(Ileranierowe)
+                        txResult.Text = ADVgen(resultLength)
                 End Select
             Case CheckState.Unchecked
                 Select Case cbStartsWith.CheckState
                     Case CheckState.Checked
-                        txResult.Text = startsString & gen(Ileranierowe)
+                        txResult.Text = startsString & gen(resultLength)
                     Case CheckState.Unchecked
-                        txResult.Text = gen(Ileranierowe)
+                        txResult.Text = gen(resultLength)
                 End Select
         End Select
 
@@ -120,12 +120,12 @@ Public Class Form1
     End Sub
 
     Private Sub CopyToClipboardToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyToClipboardToolStripMenuItem.Click
-        Dim name As String
-        name = ListBox1.SelectedItem
+        Dim selectedText As String
+        selectedText = ListBox1.SelectedItem
 
         ' SelectedItem is Nothing when no row is selected.
-        If Not String.IsNullOrEmpty(name) Then
-            System.Windows.Forms.Clipboard.SetText(name)
+        If Not String.IsNullOrEmpty(selectedText) Then
+            System.Windows.Forms.Clipboard.SetText(selectedText)
         End If
     End Sub
 
